@@ -42,12 +42,12 @@ Public Class Form1Tests
         Return texts
     End Function
 
-    ' Clicks the button and waits until the map that the click asks for has loaded or failed.
-    Private Sub ClickAndWaitForMap(button As Button)
+    ' Runs the action and waits until the map that it asks for has loaded or failed.
+    Private Sub WaitForMap(action As Action)
         Dim loaded = False
         Dim handler As System.ComponentModel.AsyncCompletedEventHandler = Sub() loaded = True
         AddHandler Form.Karte.LoadCompleted, handler
-        button.PerformClick()
+        action()
         Dim deadline = Now.AddSeconds(20)
         While Not loaded AndAlso Now < deadline
             Application.DoEvents()
@@ -55,6 +55,15 @@ Public Class Form1Tests
         End While
         RemoveHandler Form.Karte.LoadCompleted, handler
         Assert.True(loaded, "the map did not load")
+    End Sub
+
+    ' Raises a control's event as the user's action does, through its protected On... method.
+    Private Shared Sub Raise(control As Control, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {e})
+    End Sub
+
+    Private Sub ReleaseZoomBar()
+        Raise(Form.ZoomBar, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -85,7 +94,7 @@ Public Class Form1Tests
         Form = Start()
         Form.loca1.Text = "JO51LM"
         Form.loca2.Text = "JN58TD"
-        ClickAndWaitForMap(Form.Button1)
+        WaitForMap(AddressOf Form.Button1.PerformClick)
         Assert.Equal(" 378 Km", Form.EntfernungTXT.Text)
         Assert.Equal(" 172.5 Grad", Form.RichtungTXT.Text)
         Assert.Equal(" Ergebnis: JO51LM => JN58TD ", Form.GroupBox2.Text)
@@ -124,6 +133,62 @@ Public Class Form1Tests
         Assert.Equal({"Ungültige Eingabe: JO51L"}, Messages(AddressOf Form.Button1.PerformClick))
         Assert.Equal("--", Form.EntfernungTXT.Text)
         Assert.Equal("AA00AA", Stored("Locator1"))
+    End Sub
+
+    <Fact>
+    Public Sub KarteShowsTheMapOfEachLocatorAndEnablesTheZoomBar()
+        Store("Zoom", 9)
+        Form = Start()
+        Form.loca1.Text = "JO51LM"
+        Form.loca2.Text = "JN58TD"
+        WaitForMap(AddressOf Form.Button2.PerformClick)
+        Assert.Equal("http://maps.google.com/maps/api/staticmap?size=480x480&zoom= 9&center= 51.5208333333333, 10.9583333333333&markers=color:blue|label:1| 51.5208333333333, 10.9583333333333&sensor=false", Form.Karte.ImageLocation)
+        Assert.True(Form.ZoomBar.Enabled)
+        WaitForMap(AddressOf Form.Button3.PerformClick)
+        Assert.Equal("http://maps.google.com/maps/api/staticmap?size=480x480&zoom= 9&center= 48.1458333333333, 11.625&markers=color:blue|label:2| 48.1458333333333, 11.625&sensor=false", Form.Karte.ImageLocation)
+    End Sub
+
+    <Fact>
+    Public Sub ZoomBarReleaseStoresZoomAndReloadsOnlyASingleMap()
+        Store("Zoom", 12)
+        Form = Start()
+        Form.loca2.Text = "JN58TD"
+        WaitForMap(AddressOf Form.Button3.PerformClick)
+        Assert.Equal("http://maps.google.com/maps/api/staticmap?size=480x480&zoom= 12&center= 48.1458333333333, 11.625&sensor=false", Form.Karte.ImageLocation)
+        Form.ZoomBar.Value = 5
+        WaitForMap(AddressOf ReleaseZoomBar)
+        Assert.Equal(5, Stored("Zoom"))
+        Assert.Equal("http://maps.google.com/maps/api/staticmap?size=480x480&zoom= 5&center= 48.1458333333333, 11.625&markers=color:blue|label:2| 48.1458333333333, 11.625&sensor=false", Form.Karte.ImageLocation)
+
+        Form.loca1.Text = "JO51LM"
+        WaitForMap(AddressOf Form.Button1.PerformClick)
+        Assert.False(Form.ZoomBar.Enabled)
+        Dim twoPointMap = Form.Karte.ImageLocation
+        Form.ZoomBar.Value = 7
+        ReleaseZoomBar()
+        Assert.Equal(7, Stored("Zoom"))
+        Assert.Equal(twoPointMap, Form.Karte.ImageLocation)
+    End Sub
+
+    ' Mono looks an address up along PATH as a program name; the link stand-in stands there under
+    ' both addresses, so a click throws unless it hands on exactly that address.
+    <Fact>
+    Public Sub LinksHandTheirAddressesToTheLinkHandler()
+        Dim links = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        For Each name In {"http:/www.radiotools.example", "ts3server:/voice.radiotools.example"}
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(links, name)))
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/open-link"), Path.Combine(links, name))
+        Next
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", links & ":" & oldPath)
+        Try
+            Form = Start()
+            Raise(Form.LinkLabel1, "OnClick", EventArgs.Empty)
+            Raise(Form.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Form.LinkLabel2.Links(0)))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+            Directory.Delete(links, True)
+        End Try
     End Sub
 
     <Fact>
