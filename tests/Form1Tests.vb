@@ -32,7 +32,7 @@ Public Class Form1Tests
         Using t As New Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                       texts.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                                       texts.Add(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
                                        box.Close()
                                    Next
                                End Sub
