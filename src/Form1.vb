@@ -22,7 +22,8 @@ Public Class Form1
                 regStart = Registry.CurrentUser.OpenSubKey("Software", True)
                 ' CreateSubKey also opens an existing key without error. The second OpenSubKey
                 ' gives a writable handle on it.
-                regStart.CreateSubKey("RalmeVio\LocatorRechner2")
+                regStart.CreateSubKey("RalmeVio\LocatorRechner2").Close()
+                regStart.Close()
                 regStart = Registry.CurrentUser.OpenSubKey("Software\RalmeVio\LocatorRechner2", True)
                 regStart.SetValue("Locator1", loca1.Text)
                 regStart.Close()
@@ -128,7 +129,7 @@ Public Class Form1
         i = 0
         While i <= 9
             ' Transformation der Rohdaten in Integerdatensätze des Zielsystems 
-            LocatorZahl(i) = Asc(Locatorstring(i)) - Asc("A")
+            LocatorZahl(i) = Asc(UCase(Locatorstring(i))) - Asc("A")
             i += 1
         End While
 
@@ -153,7 +154,8 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim regStart As RegistryKey
         regStart = Registry.CurrentUser.OpenSubKey("Software", True)
-        regStart.CreateSubKey("RalmeVio\LocatorRechner2")
+        regStart.CreateSubKey("RalmeVio\LocatorRechner2").Close()
+        regStart.Close()
         regStart = Registry.CurrentUser.OpenSubKey("Software\RalmeVio\LocatorRechner2", True)
         ' When no value is saved yet, loca1 becomes empty and replaces the designer default.
         loca1.Text = regStart.GetValue("Locator1", "").ToString
@@ -216,7 +218,8 @@ Public Class Form1
         ' Zoom in die Registry schreiben
         Dim regStart As RegistryKey
         regStart = Registry.CurrentUser.OpenSubKey("Software", True)
-        regStart.CreateSubKey("RalmeVio\LocatorRechner2")
+        regStart.CreateSubKey("RalmeVio\LocatorRechner2").Close()
+        regStart.Close()
         regStart = Registry.CurrentUser.OpenSubKey("Software\RalmeVio\LocatorRechner2", True)
         regStart.SetValue("Zoom", ZoomBar.Value)
         regStart.Close()

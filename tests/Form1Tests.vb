@@ -109,8 +109,10 @@ Public Class Form1Tests
         Assert.Equal("JO51LM", Stored("Locator1"))
     End Sub
 
-    ' The bearing's other branches: target to the west (the last compass image), due south, same point.
+    ' The bearing's other branches: target to the west (the last compass image), due south, same
+    ' point; and a locator in lowercase letters.
     <Theory>
+    <InlineData("jn58td", " 378 Km", " 172.5 Grad")>
     <InlineData("JP51KM", " 1111.2 Km", " 359.8 Grad")>
     <InlineData("JO51LA", " 55.6 Km", " 180 Grad")>
     <InlineData("JO51LM", " 0 Km", " 0 Grad")>
