@@ -54,21 +54,21 @@ Public Class Form1
         Dim Dist As Double                   ' Entfernung in Seemeilen 
         ' Example: CS = 0.01 rad is 0.573°, which gives 34.4 Sm and then 63.7 km.
         Dim KM As Double                     ' Entfernung in Km 
-        Dim Phi1 As Double                   ' Längengrad Pos1 
-        Dim Lambda1 As Double                ' Breitengrad Pos1 
-        Dim Phi2 As Double                   ' Längengrad Pos2 
-        Dim Lambda2 As Double                ' Breitengrad Pos2 
+        Dim Lambda1 As Double                ' Längengrad Pos1 
+        Dim Phi1 As Double                   ' Breitengrad Pos1 
+        Dim Lambda2 As Double                ' Längengrad Pos2 
+        Dim Phi2 As Double                   ' Breitengrad Pos2 
         Dim Richtung As Double               ' Richtung von Pos1 nach Pos2 
         Dim RichtungGrad As Double           ' Richtung in Grad 
         Dim EndParameter(1) As Double        ' Rückgabearray 
 
-        Phi1 = Pos1(0) * Rad                 ' Längengrad Pos1 in Radiant 
-        Lambda1 = Pos1(1) * Rad              ' Breitengrad Pos1 in Radiant 
-        Phi2 = Pos2(0) * Rad                 ' Längengrad Pos2 in Radiant 
-        Lambda2 = Pos2(1) * Rad              ' Breitengrad Pos2 in Radiant 
+        Lambda1 = Pos1(0) * Rad              ' Längengrad Pos1 in Radiant 
+        Phi1 = Pos1(1) * Rad                 ' Breitengrad Pos1 in Radiant 
+        Lambda2 = Pos2(0) * Rad              ' Längengrad Pos2 in Radiant 
+        Phi2 = Pos2(1) * Rad                 ' Breitengrad Pos2 in Radiant 
 
         ' Winkel zwischen Pos1 und Pos2 berechnen 
-        CS = Acos(Sin(Lambda1) * Sin(Lambda2) + Cos(Lambda1) * Cos(Lambda2) * Cos(Phi1 - Phi2))
+        CS = Acos(Sin(Phi1) * Sin(Phi2) + Cos(Phi1) * Cos(Phi2) * Cos(Lambda1 - Lambda2))
 
         ' Entfernung in Seemeilen berechnen (1 Bogenminute = 1 Sm) 
         Dist = Round((DegOne * CS * 60) * 10) / 10 ' auf eine Stelle nach dem Komma runden 
@@ -76,20 +76,20 @@ Public Class Form1
         KM = Round((1.852 * Dist) * 10) / 10
 
         ' Richtung berechnen 
-        If Sin(Phi2 - Phi1) > 0 Then
-            ' A positive Sin(Phi2 − Phi1) means the target lies east, so Acos gives 0..180°.
+        If Sin(Lambda2 - Lambda1) > 0 Then
+            ' A positive Sin(Lambda2 − Lambda1) means the target lies east, so Acos gives 0..180°.
             ' Otherwise the bearing is 360° minus that value.
-            Richtung = Acos((Sin(Lambda2) - Sin(Lambda1) * Cos(CS)) / (Sin(CS) * Cos(Lambda1)))
-        ElseIf Phi2 - Phi1 = 0 Then
+            Richtung = Acos((Sin(Phi2) - Sin(Phi1) * Cos(CS)) / (Sin(CS) * Cos(Phi1)))
+        ElseIf Lambda2 - Lambda1 = 0 Then
             ' Identical points also land here, because their longitude difference is 0. This
             ' avoids the division by Sin(CS) = 0 in the other branches and yields 0°.
-            If Lambda2 < Lambda1 Then
+            If Phi2 < Phi1 Then
                 Richtung = Rad * 180
             Else
                 Richtung = 0
             End If
         Else
-            Richtung = ((2 * PI) - Acos((Sin(Lambda2) - Sin(Lambda1) * Cos(CS)) / (Sin(CS) * Cos(Lambda1))))
+            Richtung = ((2 * PI) - Acos((Sin(Phi2) - Sin(Phi1) * Cos(CS)) / (Sin(CS) * Cos(Phi1))))
         End If
         ' Berechnungsergebnis in ° umrechnen und auf eine Stelle runden 
         RichtungGrad = Round((Richtung * DegOne) * 10) / 10
